@@ -15,5 +15,6 @@ Partial Public Class main
     End Sub
 
     Private Sub exitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles exitToolStripMenuItem.Click
+        Me.Close()
     End Sub
 End Class
