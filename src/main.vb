@@ -5,12 +5,12 @@ Partial Public Class main
 
     Private Sub main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
-        Dim myPlayer As String = "C:\windows\media\tada.wav"
+        Dim mediaPath As String = "C:\windows\media\tada.wav"
         ' Must come before the URL assignment; with autoStart left on, setting URL starts playback
         ' immediately.
         windowsMediaPlayer.settings.autoStart = False
         'set URL property with the variable
-        windowsMediaPlayer.URL = myPlayer
+        windowsMediaPlayer.URL = mediaPath
 
     End Sub
 
